@@ -21,6 +21,7 @@ Public Class AppTests
         Assert.Equal(Path.Combine(Path.GetTempPath(), "C1.Win.4.dll"), bundled.Location)
         Assert.Same(bundled, EmbeddedAssembly.GetAssembly(bundled.FullName))
         Dim written = File.GetLastWriteTimeUtc(bundled.Location)
+        ' A second start finds the same bytes in the temp folder and leaves the file as it is.
         app = New My.MyApplication()
         Assert.Equal(written, File.GetLastWriteTimeUtc(bundled.Location))
         Const missing = "C1.Missing.4, Version=0.0.0.0, Culture=neutral, PublicKeyToken=null"
